@@ -28,7 +28,7 @@ Public Class Player
         AddHandler answerer.Tick, Sub() AnswerBoxes()
         AddHandler starter.Tick, Sub()
                                      Dim main As BravoVel.Main = Application.OpenForms.OfType(Of BravoVel.Main)().FirstOrDefault()
-                                     If Now > deadline Then failure = New TimeoutException("The window showed no set.") : Application.ExitThread()
+                                     If Now > deadline Then failure = New TimeoutException("The window showed no set.") : Application.ExitThread() : Return
                                      If main Is Nothing OrElse main.Label1.Text = "" Then Return
                                      starter.Stop()
                                      Try
