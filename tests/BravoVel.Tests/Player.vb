@@ -57,11 +57,8 @@ Public Class Player
             Dim text As Object = box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)
             Boxes.Add(box.Text & ": " & CStr(text))
             Dim buttons As List(Of Button) = box.Controls.OfType(Of Button)().ToList()
-            If buttons.Exists(Function(b) b.Text = Reply) Then
-                buttons.Find(Function(b) b.Text = Reply).PerformClick()
-            Else
-                buttons.Find(Function(b) b.Text = "OK").PerformClick()
-            End If
+            Dim choice As Button = If(buttons.Find(Function(b) b.Text = Reply), buttons.Find(Function(b) b.Text = "OK"))
+            choice.PerformClick()
         Next
     End Sub
 
