@@ -399,6 +399,8 @@ Rest:
             LineCount += 1
             DataLine(LineCount) = reader.ReadLine()
         End While
+        reader.Close()
+        responsePic.Close()
     End Sub
     Public Sub LoadLocalData()
         Dim MyStr As String
@@ -469,7 +471,7 @@ Rest:
 
         Try
 
-            Dim info As UpdateCheckInfo = appDeployment.CheckForDetailedUpdate()
+            Dim info As UpdateCheckInfo = ApplicationDeployment.CurrentDeployment.CheckForDetailedUpdate()
 
             If (info.UpdateAvailable) Then
                 FeedbackUpdateAvailable(info.AvailableVersion, info.IsUpdateRequired, info.MinimumRequiredVersion, info.UpdateSizeBytes)
@@ -511,9 +513,9 @@ Rest:
         If e.Cancelled Then
             asyncUpdateStatusLabel.Text = "Cancelled."
         ElseIf e.Error IsNot Nothing Then
-            asyncCheckStatusLabel.Text = "ERROR: " & e.Error.Message
+            asyncUpdateStatusLabel.Text = "ERROR: " & e.Error.Message
         Else
-            asyncCheckStatusLabel.Text = "Complete."
+            asyncUpdateStatusLabel.Text = "Complete."
 
             ' Equal versions mean the download brought nothing newer.
             If (appDeployment.UpdatedVersion = appDeployment.CurrentVersion) Then
@@ -616,7 +618,7 @@ Rest:
     End Sub
     Private Sub UpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem.Click
         Try
-            If (Not appDeployment.Update()) Then
+            If (Not ApplicationDeployment.CurrentDeployment.Update()) Then
                 FeedbackNoUpdateAvailable()
             Else
                 QueryRestart()

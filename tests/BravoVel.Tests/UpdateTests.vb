@@ -45,6 +45,18 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
+    Public Sub UpdateAndCheckForUpdatesShowTheErrorWhenNotDeployed()
+        Player.Play(Player.QuizFolder(), Sub(main)
+                                             Const NotDeployed As String = "System.Deployment.Application.DeploymentException: The following error occurred: "
+                                             main.UpdateToolStripMenuItem.PerformClick()
+                                             Assert.StartsWith(NotDeployed, Player.Boxes.Last())
+                                             Player.Raise(main.checkForUpdatesLinkLabel, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(main.checkForUpdatesLinkLabel.Links(0)))
+                                             Assert.StartsWith(NotDeployed, Player.Boxes.Last())
+                                             Assert.Equal(3, Player.Boxes.Count)
+                                         End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CheckForUpdatesShowsTheAvailableUpdateOrUpToDate()
         PlayDeployed(Sub(main)
                          Dim link As New LinkLabelLinkClickedEventArgs(main.checkForUpdatesLinkLabel.Links(0))
