@@ -1,10 +1,12 @@
 Imports System.IO
 
 ''' <summary>
-''' Runs the program as deployed: CLICKONCE_ACTIVATION_URI points at a deployment manifest written
-''' here. The test host's own version (the entry assembly's) is below 99 and not below 1.
+''' Runs the program deployed, where CLICKONCE_ACTIVATION_URI points at a deployment manifest written
+''' here, and not deployed, where it is unset. The test host's own version (the entry assembly's) is
+''' below 99 and not below 1.
 ''' </summary>
 Public Class UpdateTests
+    Private Const DeploymentError As String = "System.Deployment.Application.DeploymentException: The following error occurred: "
     Private ReadOnly Manifest As String = Path.Combine(Player.QuizFolder(), "BravoVel.application")
 
     Private Sub Publish(ByVal version As String, ByVal minimum As String)
@@ -39,21 +41,21 @@ Public Class UpdateTests
                          Assert.EndsWith("Restart now?", Player.Boxes.Last())
                          File.Delete(Manifest)
                          main.UpdateToolStripMenuItem.PerformClick()
-                         Assert.StartsWith("System.Deployment.Application.DeploymentException: The following error occurred: ", Player.Boxes.Last())
+                         Assert.StartsWith(DeploymentError, Player.Boxes.Last())
                          Assert.Equal(3, Player.Boxes.Count)
                      End Sub)
     End Sub
 
     <Fact>
     Public Sub UpdateAndCheckForUpdatesShowTheErrorWhenNotDeployed()
-        Player.Play(Player.QuizFolder(), Sub(main)
-                                             Const NotDeployed As String = "System.Deployment.Application.DeploymentException: The following error occurred: "
-                                             main.UpdateToolStripMenuItem.PerformClick()
-                                             Assert.StartsWith(NotDeployed, Player.Boxes.Last())
-                                             Player.Raise(main.checkForUpdatesLinkLabel, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(main.checkForUpdatesLinkLabel.Links(0)))
-                                             Assert.StartsWith(NotDeployed, Player.Boxes.Last())
-                                             Assert.Equal(3, Player.Boxes.Count)
-                                         End Sub)
+        Player.Play(Player.QuizFolder(),
+                    Sub(main)
+                        main.UpdateToolStripMenuItem.PerformClick()
+                        Assert.StartsWith(DeploymentError, Player.Boxes.Last())
+                        Player.Raise(main.checkForUpdatesLinkLabel, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(main.checkForUpdatesLinkLabel.Links(0)))
+                        Assert.StartsWith(DeploymentError, Player.Boxes.Last())
+                        Assert.Equal(3, Player.Boxes.Count)
+                    End Sub)
     End Sub
 
     <Fact>
