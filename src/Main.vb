@@ -48,7 +48,7 @@ Public Class Main
         Application.Run(My.Forms.Main)
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
     Dim Row, Col As Integer
     Public Sub PrintXY(ByVal TWord As String, ByVal TRow As Integer, ByVal TCol As Integer)
@@ -607,7 +607,7 @@ Rest:
     ''' <summary>
     ''' Hides the form and shows the tray icon. Clicking the icon reverses this.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendToTray.Click
+    Private Sub btnSendToTray_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendToTray.Click
         NotifyIcon1.Visible = True
         Me.Visible = False
     End Sub
