@@ -391,16 +391,16 @@ Rest:
         Dim mCount As Integer = 1
         Dim str As String = "http://www.moviequiz.example/" & WebFile & ".txt"
         str = "http://devserver.example/test/test.txt"
-        Dim requestPic As WebRequest = WebRequest.Create(str)
-        Dim responsePic As WebResponse = CType(requestPic.GetResponse(), HttpWebResponse)
-        Dim reader As StreamReader = New StreamReader(responsePic.GetResponseStream())
+        Dim request As WebRequest = WebRequest.Create(str)
+        Dim response As WebResponse = request.GetResponse()
+        Dim reader As StreamReader = New StreamReader(response.GetResponseStream())
         LineCount = 0
         While Not reader.EndOfStream
             LineCount += 1
             DataLine(LineCount) = reader.ReadLine()
         End While
         reader.Close()
-        responsePic.Close()
+        response.Close()
     End Sub
     Public Sub LoadLocalData()
         Dim MyStr As String
