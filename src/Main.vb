@@ -259,7 +259,7 @@ Public Class Main
         ' leaves -1, and nothing is drawn.
         RecordCount -= 1
         For I = 0 To RecordCount
-            PrintXY((items(I)), (GRow(I)), (GCol(I)))
+            PrintXY(items(I), GRow(I), GCol(I))
         Next
         ' Closes file number 1, which LoadLocalData opened and left open.
         FileClose(1)
@@ -568,7 +568,7 @@ Rest:
         TextLabels(ItemOn).Font = New Font("MS Mincho", 14, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Dim tmpText, KeyVar As String
         tmpText = UCase(sender.TEXT)
-        KeyVar = UCase((KeyData(ItemOn)))
+        KeyVar = UCase(KeyData(ItemOn))
         ' Only the first letter of the current answer counts, compared case-insensitively with the
         ' pressed button's caption. sender.TEXT is late-bound.
         If Mid(KeyVar, 1, 1) = tmpText Then
